@@ -42,8 +42,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\vt01.MDB;Jet OLED"& _ 
-            "B:Database Password=YOUR_DB_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/vt01.db")>  _
         Public ReadOnly Property vt01ConnectionString() As String
             Get
                 Return CType(Me("vt01ConnectionString"),String)
@@ -53,11 +52,19 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\vt02.MDB;Jet OLED"& _ 
-            "B:Database Password=YOUR_DB_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/vt02.db")>  _
         Public ReadOnly Property vt02ConnectionString() As String
             Get
                 Return CType(Me("vt02ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("stubs/lisans.html")>  _
+        Public ReadOnly Property Lisans_Sayfasi() As String
+            Get
+                Return CType(Me("Lisans_Sayfasi"),String)
             End Get
         End Property
     End Class
