@@ -1,6 +1,6 @@
 Public Class Form1
     Public HardDiskNo As String
-    Public Sayfa_Adresi As String
+    Public Sayfa_Adresi As String = IO.Path.Combine(Application.StartupPath, My.Settings.Lisans_Sayfasi)
     Public Program_Adi As String = "Ambar Takip"
     ''' <summary>
     ''' Every failed check shows a message and ends the whole program with End, so callers open

@@ -36,6 +36,7 @@ Public Class Form51
         KullanicilarTableAdapter.Insert(Trim(TextBox26.Text), Trim(TextBox1.Text))
         Form50.KullaniciDoldur()
         MsgBox("          " & "'" & Trim(TextBox26.Text) & "' Adli Kullanici Basariyla Olusturulmustur. 'Kayitli Kullanicilar' Listesinden Kullanicinizi Secip, Yetkilendirme Islemlerine Baslayabilirsiniz.", 0, "Kullanici Olusturma Basarili")
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -1,0 +1,3 @@
+Public Class Form53
+
+End Class

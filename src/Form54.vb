@@ -1,0 +1,3 @@
+Public Class Form54
+
+End Class
