@@ -37,6 +37,7 @@ Public Class Form14
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -86,6 +87,7 @@ Public Class Form14
                 Form57.Toplam_Hesapla()
             End If
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 

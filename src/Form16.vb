@@ -44,6 +44,7 @@ Public Class Form16
         ' Runs after all lines are added so totals are recalculated from them.
         Form15.Toplam_Hesapla()
 
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -2,6 +2,20 @@ Imports System.IO.Compression
 Partial Public Class Form43
     Inherits System.Windows.Forms.Form
 
+    Private Sub Form43_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ExcelBekle.Visible = False
+        FirmalarTableAdapter.Fill(Vt01DataSet.firmalar)
+    End Sub
+
+    ''' <summary>
+    ''' Button2 "Tumunu Sec" ticks every firm and Button3 "Tum Secimi Kaldir" unticks them.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button3.Click
+        For Each Satir As DataGridViewRow In FirmalarDataGridView.Rows
+            Satir.Cells(0).Value = sender Is Button2
+        Next
+    End Sub
+
 
     ''' <summary>
     ''' Orders rows by real date when a cell reads as a date. Any other value, or a failed

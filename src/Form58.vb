@@ -142,6 +142,7 @@ Public Class Form58
         ' for a tender that no longer exists.
         Me.Ihale_detayTableAdapter.Sil(Ihale_koduTextBox.Text)
         Me.IhalelerTableAdapter.Sil(Ihale_koduTextBox.Text)
+        Me.IhalelerTableAdapter.Fill(Me.Vt02DataSet.ihaleler)
         Temizle()
         MsgBox("          Ihaleniz Basariyla Silindi.!")
     End Sub
