@@ -10,6 +10,7 @@ Public Class Form23
 
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -90,6 +91,7 @@ Public Class Form23
         End If
         ExcelBekle.Visible = False
         ' Also reached when no sheet is listed, so the form closes either way.
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

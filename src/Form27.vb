@@ -8,6 +8,7 @@ Public Class Form27
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -67,6 +68,7 @@ Public Class Form27
 
         ExcelBekle.Visible = False
 
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -14,6 +14,7 @@ Public Class Form31
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -64,6 +65,7 @@ Public Class Form31
         End If
         ExcelBekle.Visible = False
         ' Runs on both paths, so an empty list still closes the window.
+        Me.Close()
         Me.Dispose()
 
 

@@ -59,6 +59,7 @@ Public Class Form33
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -84,6 +85,7 @@ Public Class Form33
                 End If
             Next
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -64,6 +64,7 @@ Public Class Form35
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -98,6 +99,7 @@ Public Class Form35
             Next
         End If
 
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class
