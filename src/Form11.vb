@@ -40,6 +40,9 @@ Public Class Form11
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Closing first ends the modal loop, so the calling form is enabled again (Mono leaves it
+        ' disabled when a modal form is only disposed); disposing then gives a fresh list next time.
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -69,6 +72,7 @@ Public Class Form11
             ' Calories are recalculated once, after all ticked rows are added.
             Form10.kalori_hesapla()
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -36,6 +36,9 @@ Public Class Form19
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Closing first ends the modal loop, so the calling form is enabled again (Mono leaves it
+        ' disabled when a modal form is only disposed); disposing then gives a fresh list next time.
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -48,6 +51,7 @@ Public Class Form19
                 End If
             Next
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -51,9 +51,9 @@ Public Class Form56
             MM = MM.Replace("g", "")
             MM = MM.Replace("ad.", "")
             MM = MM.Replace("ad", "")
-            ' Dots become commas only after unit stripping, since the unit forms contain dots:
-            ' "1.5 gr." becomes "1,5 ".
-            MM = MM.Replace(".", ",")
+            ' Dots become the regional decimal separator only after unit stripping, since the unit
+            ' forms contain dots: "1.5 gr." becomes "1,5 " with a comma separator.
+            MM = MM.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
             DataGridView1.Rows.Add("", ObjExcel.Cells(CC, 2).Value, "", MM)
             CC = CC + 1
             AA = ObjExcel.Cells(CC, 1).Value
