@@ -29,6 +29,9 @@ Public Class Form20
         YemeklerDataGridView.ClearSelection()
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Closing first ends the modal loop, so the calling form is enabled again (Mono leaves it
+        ' disabled when a modal form is only disposed); disposing then gives a fresh list next time.
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -79,6 +82,7 @@ Public Class Form20
             Next i
         End If
         ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -17,6 +17,9 @@ Public Class Form22
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Closing first ends the modal loop, so the calling form is enabled again (Mono leaves it
+        ' disabled when a modal form is only disposed); disposing then gives a fresh list next time.
+        Me.Close()
         Me.Dispose()
 
     End Sub
@@ -74,6 +77,7 @@ Public Class Form22
 
         End If
         ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
 
     End Sub

@@ -67,6 +67,9 @@ Public Class Form25
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' Closing first ends the modal loop, so the calling form is enabled again (Mono leaves it
+        ' disabled when a modal form is only disposed); disposing then gives a fresh list next time.
+        Me.Close()
         Me.Dispose()
 
     End Sub
@@ -100,6 +103,7 @@ Public Class Form25
             Next
 
         End If
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class
