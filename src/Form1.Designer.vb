@@ -496,7 +496,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImage = My.Resources.Resources.ana_sayfa_fon2
-        Me.ClientSize = New System.Drawing.Size(1120, 743)
+        Me.ClientSize = New System.Drawing.Size(994, 743)
         Me.ControlBox = False
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.Label24)

@@ -19,6 +19,43 @@ Partial Public Class Form21
     Friend WithEvents Tabela_yemeklerTableAdapter As AmbarTakip.vt02DataSetTableAdapters.tabela_yemeklerTableAdapter
 
     Public Secilen_Tabela_Kodu As String
+
+    Public Function Temizle()
+        DataGridView1.Rows.Clear()
+        DataGridView2.Rows.Clear()
+        DataGridView3.Rows.Clear()
+        DataGridView4.Rows.Clear()
+        DataGridView5.Rows.Clear()
+        DataGridView6.Rows.Clear()
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        TextBox3.Text = ""
+        TextBox4.Text = ""
+        TextBox5.Text = ""
+        TextBox6.Text = ""
+        TextBox7.Text = ""
+        Label11.Text = "0"
+        Label12.Text = "0"
+        Label13.Text = "0"
+        Secilen_Tabela_Kodu = ""
+        Return 1
+    End Function
+
+    Private Sub Form21_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ExcelBekle.Visible = False
+        Temizle()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Trim(Form1.Label8.Text) <> "Yonetici" Then
+            Form1.YetkiBul(13)
+            If Form1.YetkilerDataGridView.Rows.Count = 0 Then
+                MsgBox("          Yemek Tabelasi Goruntuleme Yetkiniz Yoktur.", MsgBoxStyle.OkOnly, "Yetki Kisitlamasi")
+                Exit Sub
+            End If
+        End If
+        Form23.ShowDialog()
+    End Sub
     ''' <summary>
     ''' Checks run in a fixed order: missing materials (warning only), missing stock entries (hard
     ''' stop), permission, then final confirmation. Only after all of them pass are quantities

@@ -1,4 +1,3 @@
-Imports System.String
 Imports System.Data.OleDb
 
 Public Class Form49
