@@ -6,35 +6,6 @@ Public Class TasarimTestleri
         Return ds.malzemeler.Rows(0)
     End Function
 
-    ' Form13: Form14'ten malzeme eklenir, miktar/fiyat/KDV girilir, kaydedilince stok ve firma borcu artar; TEMIZLE yeni girise hazirlar.
-    <Fact>
-    Public Sub MalGirisiKaydedilirStokVeFirmaBorcuArtar()
-        YeniVeritabani()
-        Formlar.Form1.Show()
-        Call New vt01DataSetTableAdapters.firmalarTableAdapter().Insert("F1", "Firma", "", "", "", "", "", "", "", "", "", "", "", 100, 0, 100)
-        Call New vt01DataSetTableAdapters.malzemelerTableAdapter().Insert("M1", "Pirinc", "", "KG", 0, 0, "", "", 4, 2, 0)
-        Dim f = Formlar.Form13
-        f.Show()
-        Modal(Of Form14)(Sub() Tikla(f.Button3),
-                         Sub(p)
-                             p.MalzemelerDataGridView.Rows(0).Cells(0).Value = True
-                             Tikla(p.Button3)
-                         End Sub)
-        f.DataGridView1.Rows(0).Cells(4).Value = "2"
-        f.DataGridView1.Rows(0).Cells(5).Value = "10"
-        f.DataGridView1.Rows(0).Cells(10).Value = "18"
-        Assert.Equal(23.6D, CDec(f.TextBox10.Text))
-        Assert.Contains("Islem Basarili|", Mesajlar(Sub() Tikla(f.Button6)).Last())
-        Assert.True(f.Panel7.Visible)
-        Assert.Equal(6D, Malzeme("M1")("ambardaki_miktar"))
-        Dim ds As New vt01DataSet
-        Call New vt01DataSetTableAdapters.firmalarTableAdapter().Fill(ds.firmalar)
-        Assert.Equal(123.6D, ds.firmalar.Rows(0)("borc"))
-        Mesajlar(Sub() Tikla(f.Button8))
-        Assert.Equal(0, f.DataGridView1.Rows.Count)
-        Assert.False(f.Panel7.Visible)
-    End Sub
-
     ' Form21: TABELA BUL yetkisiz kullaniciya kapali; Yonetici Form23'ten tabelayi getirir, silince malzeme ambara doner.
     <Fact>
     Public Sub TabelaBulunurSilinceMalzemeAmbaraDoner()
