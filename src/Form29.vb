@@ -61,6 +61,7 @@ Public Class Form29
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Close()
         Dispose()
     End Sub
 
@@ -87,6 +88,7 @@ Public Class Form29
             Next
         End If
         ' The form closes whether or not any row was added.
+        Close()
         Dispose()
     End Sub
 
