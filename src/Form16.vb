@@ -33,8 +33,8 @@ Public Class Form16
         Form15.TextBox4.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(10).Value)
         Form15.TextBox5.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(11).Value)
         Form15.TextBox3.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(12).Value)
-        Form15.Label20.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(26).Value)
-        Form15.Label21.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(27).Value)
+        Form15.Label20.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(27).Value)
+        Form15.Label21.Text = Trim(Me.Mal_girisleriDataGridView.Rows(0).Cells(26).Value)
 
         For i = 0 To Me.Mal_girisleriDataGridView.Rows.Count - 1
             ' Every row of the receipt adds one item line, and column 25 is inserted before 19, so

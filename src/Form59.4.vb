@@ -118,7 +118,7 @@ Partial Public Class Form59
         KurusBilgi = KurusBilgi.Substring(0, Len(KurusBilgi) - 2)
 
         combobox161.Cells(xSatir, 1).Value = "Yukarıda " & DataGridView1.Rows.Count & " kalem ve #" & Oku(KurusBilgi) & "LİRA" & Oku(TamSayi) & "KURUŞ# kıymetindeki eşya"
-        combobox161.Cells(xSatir + 1, 1).Value = FirmalarComboBox.Text & " Firmasından teslim alınmıştır."
+        combobox161.Cells(xSatir + 1, 1).Value = Trim(UnvaniTextBox.Text) & " Firmasından teslim alınmıştır."
 
         ' This leaves two blank rows below the supplier line. The date goes in the row just above
         ' "Ambar Memuru".
