@@ -97,6 +97,20 @@ Public Class Form1
         Return (1)
 
     End Function
+    ''' <summary>
+    ''' The permission check of the menus: Yonetici skips it; any other user needs a row for the
+    ''' code, else the refusal "... Yetkiniz Yoktur." is shown and False comes back.
+    ''' </summary>
+    Function Yetkili(YetkiKodu As Integer, Islem As String) As Boolean
+        If Trim(Label8.Text) <> "Yonetici" Then
+            YetkiBul(YetkiKodu)
+            If YetkilerDataGridView.Rows.Count = 0 Then
+                MsgBox("          " & Islem & " Yetkiniz Yoktur.", , "Yetki Kisitlamasi")
+                Return False
+            End If
+        End If
+        Return True
+    End Function
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         YillarTableAdapter.Fill(Vt01DataSet.yillar)

@@ -1,25 +1,11 @@
 Public Class Form12
 
-    ''' <summary>
-    ''' Yonetici skips the lookup; every other user needs a row for the given permission code.
-    ''' </summary>
-    Private Function Yetkili(YetkiKodu As Integer, Islem As String) As Boolean
-        If Trim(Form1.Label8.Text) <> "Yonetici" Then
-            Form1.YetkiBul(YetkiKodu)
-            If Form1.YetkilerDataGridView.Rows.Count = 0 Then
-                MsgBox("          " & Islem & " Yetkiniz Yoktur.", , "Yetki Kisitlamasi")
-                Return False
-            End If
-        End If
-        Return True
-    End Function
-
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If Yetkili(9, "Yeni Mal Girisi Yapma") Then Form13.ShowDialog()
+        If Form1.Yetkili(9, "Yeni Mal Girisi Yapma") Then Form13.ShowDialog()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If Yetkili(9, "Yeni Mal Girisi Yapma") Then Form59.ShowDialog()
+        If Form1.Yetkili(9, "Yeni Mal Girisi Yapma") Then Form59.ShowDialog()
     End Sub
 
     ' The history screens check their view and delete codes themselves.
@@ -28,7 +14,7 @@ Public Class Form12
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        If Yetkili(14, "Yeni Yemek Tabelasi Olusturma") Then Form17.ShowDialog()
+        If Form1.Yetkili(14, "Yeni Yemek Tabelasi Olusturma") Then Form17.ShowDialog()
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
@@ -36,7 +22,7 @@ Public Class Form12
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        If Yetkili(17, "Yeni Muzekkere Cikisi Olusturma") Then Form24.ShowDialog()
+        If Form1.Yetkili(17, "Yeni Muzekkere Cikisi Olusturma") Then Form24.ShowDialog()
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -44,7 +30,7 @@ Public Class Form12
     End Sub
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        If Yetkili(20, "Yeni Cikis Pusulasi Olusturma") Then Form28.ShowDialog()
+        If Form1.Yetkili(20, "Yeni Cikis Pusulasi Olusturma") Then Form28.ShowDialog()
     End Sub
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
@@ -52,15 +38,15 @@ Public Class Form12
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
-        If Yetkili(21, "Ambar Talep Fisi Hazirlama") Then Form32.ShowDialog()
+        If Form1.Yetkili(21, "Ambar Talep Fisi Hazirlama") Then Form32.ShowDialog()
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        If Yetkili(22, "Ambar Siparis Fisi Hazirlama") Then Form34.ShowDialog()
+        If Form1.Yetkili(22, "Ambar Siparis Fisi Hazirlama") Then Form34.ShowDialog()
     End Sub
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
-        If Yetkili(27, "Ihale Olusturma") Then Form57.ShowDialog()
+        If Form1.Yetkili(27, "Ihale Olusturma") Then Form57.ShowDialog()
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click

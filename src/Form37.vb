@@ -2,20 +2,6 @@ Imports System.ComponentModel
 Public Class Form37
 
     ''' <summary>
-    ''' Yonetici skips the lookup; every other user needs a row for the given permission code.
-    ''' </summary>
-    Private Function Yetkili(YetkiKodu As Integer, Islem As String) As Boolean
-        If Trim(Form1.Label8.Text) <> "Yonetici" Then
-            Form1.YetkiBul(YetkiKodu)
-            If Form1.YetkilerDataGridView.Rows.Count = 0 Then
-                MsgBox("          " & Islem & " Yetkiniz Yoktur.", , "Yetki Kisitlamasi")
-                Return False
-            End If
-        End If
-        Return True
-    End Function
-
-    ''' <summary>
     ''' Refills the firms keeping the chosen one selected, then its payments. Form39 calls this
     ''' after deleting a payment.
     ''' </summary>
@@ -40,7 +26,7 @@ Public Class Form37
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If Not Yetkili(23, "Firmaya Yeni Odeme Yapma") Then Exit Sub
+        If Not Form1.Yetkili(23, "Firmaya Yeni Odeme Yapma") Then Exit Sub
         If Len(Trim(UnvaniTextBox.Text)) = 0 Then
             MsgBox("          Odeme Yapilacak Firmayi Secmemissiniz.", , "Firma Yok")
             Exit Sub
@@ -60,7 +46,7 @@ Public Class Form37
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If Not Yetkili(24, "Firma Odeme Dokumu Alma") Then Exit Sub
+        If Not Form1.Yetkili(24, "Firma Odeme Dokumu Alma") Then Exit Sub
         If OdemelerDataGridView.Rows.Count = 0 Then Exit Sub
         Dim i As Integer = 5
         Dim Toplam As Decimal = 0
@@ -108,7 +94,7 @@ Public Class Form37
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        If Not Yetkili(25, "Firmaya Yapilan Odemeleri Silme") Then Exit Sub
+        If Not Form1.Yetkili(25, "Firmaya Yapilan Odemeleri Silme") Then Exit Sub
         Form39.Label3.Text = Trim(UnvaniTextBox.Text)
         Form39.Label4.Text = Trim(Firma_koduTextBox.Text)
         Form39.ShowDialog()
