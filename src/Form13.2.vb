@@ -4,7 +4,7 @@ Partial Public Class Form13
 Public F As Boolean 'datagreid edit ve zincir cagrı engelleme
 Public Kayit_Yapildimi As Boolean
     Public Ondalik_Ayraci As String
-    Private Duzenlenecek, IstegeBagli As Color
+    Private Duzenlenecek As Color = Color.FromArgb(163, 73, 164), IstegeBagli As Color = Color.FromArgb(34, 177, 76)
     ''' <summary>
     ''' Spells a whole number in Turkish words. The number is left-padded with zeros to 15 digits
     ''' and read in groups of three, from trillions down to units. All-zero groups are skipped, so

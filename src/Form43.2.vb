@@ -16,6 +16,11 @@ Partial Public Class Form43
         Next
     End Sub
 
+    Private Sub FirmalarDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles FirmalarDataGridView.CellContentClick
+        ' The grid and its tick column are read-only, so a click toggles the tick here.
+        FirmalarDataGridView.CurrentRow.Cells(0).Value = Not FirmalarDataGridView.CurrentRow.Cells(0).Value = True
+    End Sub
+
 
     ''' <summary>
     ''' Orders rows by real date when a cell reads as a date. Any other value, or a failed

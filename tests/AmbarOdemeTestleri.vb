@@ -35,11 +35,12 @@ Public Class AmbarOdemeTestleri
     End Function
 
     ' Form12 > Yeni Mal Girisi: Form14'te iki malzeme secilir, her biri 10 x 2 (KDV ile 21.60).
-    Private Function MalGirisi(f12 As Form12, faturaNo As String) As List(Of String)
+    Private Function MalGirisi(f12 As Form12, faturaNo As String, Optional firma As Integer = 0) As List(Of String)
         Dim m As List(Of String) = Nothing
         Modal(Of Form13)(Sub() Tikla(f12.Button1),
                          Sub(f)
                              f.TextBox3.Text = faturaNo
+                             f.FirmalarComboBox.SelectedIndex = firma
                              Modal(Of Form14)(Sub() Tikla(f.Button3),
                                               Sub(g)
                                                   For Each r As DataGridViewRow In g.MalzemelerDataGridView.Rows
@@ -62,7 +63,11 @@ Public Class AmbarOdemeTestleri
         Modal(Of Form12)(Sub() Formlar.Form12.ShowDialog(),
                          Sub(f12)
                              Modal(Of Form13)(Sub() Tikla(f12.Button1),
-                                              Sub(f) Assert.StartsWith("Giris Yapilacak Malzeme Yok|", Mesajlar(Sub() Tikla(f.Button6)).Single()))
+                                              Sub(f)
+                                                  Assert.Equal(f.Label19.BackColor, f.DataGridView1.Columns(4).HeaderCell.Style.BackColor)
+                                                  Assert.Equal(f.Label20.BackColor, f.DataGridView1.Columns(5).HeaderCell.Style.BackColor)
+                                                  Assert.StartsWith("Giris Yapilacak Malzeme Yok|", Mesajlar(Sub() Tikla(f.Button6)).Single())
+                                              End Sub)
                              Assert.StartsWith("Islem Basarili|", MalGirisi(f12, "FT-1").Last())
                          End Sub)
         Dim ds = Vt01()
@@ -214,6 +219,30 @@ Public Class AmbarOdemeTestleri
                                                        f.DateTimePicker1.Value = Date.Today.AddDays(-1)
                                                        Dim sayfa = Excel(Sub() Tikla(f.Button10))
                                                        Assert.Equal({"Un,10", "Seker,10"}.OrderBy(Function(s) s), sayfa.Skip(6).OrderBy(Function(s) s))
+                                                   End Sub))
+    End Sub
+
+    ' Ambar durum raporu: bir firma tik hucresine tiklanarak secilir, ikinci tiklama secimi kaldirir; rapor yalniz secilen firmanin alimlarini listeler.
+    <Fact>
+    Public Sub AmbarDurumRaporuTekFirmaSecilir()
+        Hazirla()
+        Call New vt01DataSetTableAdapters.firmalarTableAdapter().Insert("F2", "Beta Gida", "", "", "", "", "", "", "", "", "", "", "", 0, 0, 0)
+        Modal(Of Form12)(Sub() Formlar.Form12.ShowDialog(),
+                         Sub(f12)
+                             MalGirisi(f12, "FT-1")
+                             MalGirisi(f12, "FT-2", 1)
+                         End Sub)
+        Modal(Of Form40)(Sub() Formlar.Form40.ShowDialog(),
+                         Sub(f40) Modal(Of Form43)(Sub() Tikla(f40.Button2),
+                                                   Sub(f)
+                                                       Dim tik = Sub(satir As Integer)
+                                                                     f.FirmalarDataGridView.CurrentCell = f.FirmalarDataGridView.Rows(satir).Cells(0)
+                                                                     GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.FirmalarDataGridView, {New DataGridViewCellEventArgs(0, satir)})
+                                                                 End Sub
+                                                       tik(0) : tik(1) : tik(0)
+                                                       f.CheckBox1.Checked = True : f.CheckBox5.Checked = True : f.CheckBox8.Checked = True
+                                                       f.DateTimePicker1.Value = Date.Today.AddDays(-1)
+                                                       Assert.Equal({"Beta Gida,Seker", "Beta Gida,Un"}, Excel(Sub() Tikla(f.Button10)).Skip(6).OrderBy(Function(s) s))
                                                    End Sub))
     End Sub
 
