@@ -52,6 +52,7 @@ Public Class Form10
     Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
         ' Only the Kalori and Miktar cells may stay highlighted, because they are the only
         ' editable columns.
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         If DataGridView1.CurrentCell.ColumnIndex <> 3 And DataGridView1.CurrentCell.ColumnIndex <> 4 Then DataGridView1.ClearSelection()
     End Sub
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
