@@ -98,6 +98,7 @@ Public Kayit_Yapildimi As Boolean
     ''' Only the editable columns 4, 5, 7 and 10 keep a visible selection.
     ''' </summary>
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         If DataGridView1.CurrentCell.ColumnIndex <> 4 And DataGridView1.CurrentCell.ColumnIndex <> 5 And DataGridView1.CurrentCell.ColumnIndex <> 7 And DataGridView1.CurrentCell.ColumnIndex <> 10 Then DataGridView1.ClearSelection()
     End Sub
 
