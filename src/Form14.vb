@@ -18,6 +18,7 @@ Public Class Form14
     Private Sub MalzemelerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MalzemelerDataGridView.CellContentClick
         ' The grid and tick column are read-only, so ticking happens only here, by toggling the
         ' value in code.
+        If e.RowIndex < 0 Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
             MalzemelerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty
