@@ -278,6 +278,7 @@ Partial Public Class Form15
         FirmalarTableAdapter.Borc_Alacak_Bakiye_Guncelle(FormatNumber(Convert.ToDouble(iptal1), 2), FormatNumber(Convert.ToDouble(donathesabi), 2), FormatNumber(Convert.ToDouble(iptal2), 2), Trim(Firma_koduTextBox.Text))
 
 
+        Button6.Enabled = False
         For M As Integer = 0 To DataGridView1.Rows.Count - 1
             ' DoEvents lets the window repaint during long runs over many rows.
             System.Windows.Forms.Application.DoEvents()
@@ -312,6 +313,7 @@ Partial Public Class Form15
         ' Temizle empties DataGridView1, so a second click finds no rows and exits at the start.
         Temizle()
         ExcelBekle.Visible = False
+        Button6.Enabled = True
 
         MsgBox("          Mal Girisiniz Basariyla Sistemden Silindi", MsgBoxStyle.OkOnly, "Silme Basarili")
 
