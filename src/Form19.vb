@@ -17,6 +17,7 @@ Public Class Form19
     Private Sub YemeklerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles YemeklerDataGridView.CellContentClick
         ' The grid and Sec column are read-only, so a click never ticks the box itself; this
         ' handler toggles it and colours the visible cells, skipping hidden cell 1.
+        If e.RowIndex < 0 Then Exit Sub
         If YemeklerDataGridView.CurrentRow.Cells(0).Value = True Then
             YemeklerDataGridView.CurrentRow.Cells(0).Value = False
             YemeklerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty
