@@ -258,7 +258,7 @@ Partial Public Class Form26
         uyg.Range(uyg.Cells(satir + 1, 1), uyg.Cells(satir + 1, 3)).Merge()
 
         uyg.Cells(satir + 1, 1).horizontalAlignment = 3
-        uyg.Cells(satir + 1, 1).Value = Trim(TextBox4.Text)
+        uyg.Cells(satir + 1, 1).Value = ""
 
 
         uyg.Range(uyg.Cells(satir, 9), uyg.Cells(satir, 11)).Merge()
@@ -268,7 +268,7 @@ Partial Public Class Form26
 
         uyg.Range(uyg.Cells(satir + 1, 9), uyg.Cells(satir + 1, 11)).Merge()
         uyg.Cells(satir + 1, 9).horizontalAlignment = 3
-        uyg.Cells(satir + 1, 9).Value = Trim(TextBox3.Text)
+        uyg.Cells(satir + 1, 9).Value = Trim(TextBox4.Text)
 
 
         satir = satir + 3
