@@ -44,6 +44,9 @@ Public Class Form28
         Dim sayac As Integer
         Stok_Kodu = DataGridView1.Rows(Satir_No).Cells(0).Value
         Cikilacak_Miktar = DataGridView1.Rows(Satir_No).Cells(4).Value
+        For sayac = 1 To 7
+            DataGridView1.Rows(Satir_No).Cells(sayac).Style.BackColor = Color.Empty
+        Next
 
         Stok_dokumTableAdapter.Malzeme_Koduna_Gore_Bul(Vt01DataSet.stok_dokum, Trim(Stok_Kodu))
         ' Column 1 is ambara_giris_tarihi, so this sort puts the oldest lot first. The SIRALI
@@ -154,6 +157,7 @@ Public Class Form28
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
         ' Only column 4 (quantity) and column 7 (note) can be edited, so selection elsewhere is
         ' cleared.
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         If DataGridView1.CurrentCell.ColumnIndex <> 4 And DataGridView1.CurrentCell.ColumnIndex <> 7 Then
             DataGridView1.ClearSelection()
         End If
@@ -192,6 +196,8 @@ Public Class Form28
                     ' as typed.
                     If Ondalik_Ayraci = "." Then DataGridView1.Rows(Satir_No).Cells(4).Value = "0.000"
                     If Ondalik_Ayraci = "," Then DataGridView1.Rows(Satir_No).Cells(4).Value = "0,000"
+                    Hesapla(Satir_No)
+                    Toplam_Bul()
                     F = False
                     Exit Sub
                 End If
@@ -205,8 +211,14 @@ Public Class Form28
                 F = False
             End If
         Catch ex As Exception
-            ' F is cleared here as well, so that a value that fails to convert does not block
-            ' every later edit.
+            ' The quantity and its cost are zeroed, and F is cleared at the end, so that a value
+            ' that fails to convert does not block every later edit.
+            F = True
+            MsgBox("          Girilen Miktar Icin Hesaplama Yapilamadi. Cikilacak Miktar Sifirlandi.", vbOKOnly, "DIKKAT")
+            DataGridView1.Rows(Satir_No).Cells(4).Value = FormatNumber(0, 3)
+            DataGridView1.Rows(Satir_No).Cells(5).Value = FormatNumber(0, 6)
+            DataGridView1.Rows(Satir_No).Cells(6).Value = FormatNumber(0, 2)
+            Toplam_Bul()
             F = False
         End Try
     End Sub
