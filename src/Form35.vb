@@ -43,6 +43,7 @@ Public Class Form35
         ' The tick column is read-only, so ticking happens here. A click on the content of any
         ' cell toggles the current row. Cells 0, 2 and 3 are the visible columns that get
         ' highlighted.
+        If e.RowIndex < 0 OrElse MalzemelerDataGridView.CurrentRow Is Nothing Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
 
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
