@@ -9,7 +9,7 @@ Partial Public Class Form43
     Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
         ' At least one report column must be ticked before anything is queried or Excel is
         ' started.
-        If CheckBox5.Checked = False And CheckBox6.Checked = False And CheckBox7.Checked = False And CheckBox8.Checked = False And CheckBox9.Checked = False And CheckBox11.Checked = False And CheckBox12.Checked = False And CheckBox13.Checked = False And CheckBox14.Checked = False And CheckBox15.Checked = False And CheckBox16.Checked = False And CheckBox17.Checked = False Then
+        If CheckBox5.Checked = False And CheckBox6.Checked = False And CheckBox7.Checked = False And CheckBox8.Checked = False And CheckBox9.Checked = False And CheckBox10.Checked = False And CheckBox11.Checked = False And CheckBox12.Checked = False And CheckBox13.Checked = False And CheckBox14.Checked = False And CheckBox15.Checked = False And CheckBox16.Checked = False And CheckBox17.Checked = False Then
             MsgBox("          Raporda Gosterilecek Sutunlardan Hicbirisini Secmemissiniz. Raporda Yer Almasini Istediginiz Sutunlardan En Az Bir Tanesini Isaretleyin.", MsgBoxStyle.OkOnly, "Sutun Secilmedi")
             Exit Sub
         End If
