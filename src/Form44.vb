@@ -118,6 +118,10 @@ Public Class Form44
                     enBuyuk = Fsd + 2
                 End If
 
+                If (Fsd + 1 > enBuyuk) Then
+                    enBuyuk = Fsd + 1
+                End If
+
                 .Range(.Cells(Fsd, 1), .Cells(enBuyuk - 1, 4)).Select()
                 .Selection.Borders(9).Weight = 3
 
