@@ -31,6 +31,7 @@ Public Class Form56
         Dim ObjWorkBook As Object
 
         ObjExcel = CreateObject("Excel.Application")
+        Try
         ObjExcel.Visible = False
         ObjWorkBook = ObjExcel.Workbooks.Add()
         ep = ObjWorkBook.Worksheets(1)
@@ -76,8 +77,10 @@ Public Class Form56
         Next
 
 
+        Finally
         ObjExcel.Workbooks.Close()
         ObjExcel.Quit()
+        End Try
 
     End Sub
 
