@@ -176,6 +176,7 @@ Partial Public Class Form59
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
         ' A selection outside columns 4, 5, 7 and 10 is cleared, so only the marked columns show
         ' as selected.
+        If DataGridView1.CurrentCell Is Nothing Then Return
         If DataGridView1.CurrentCell.ColumnIndex <> 4 And DataGridView1.CurrentCell.ColumnIndex <> 5 And DataGridView1.CurrentCell.ColumnIndex <> 7 And DataGridView1.CurrentCell.ColumnIndex <> 10 Then DataGridView1.ClearSelection()
     End Sub
 
