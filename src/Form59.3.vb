@@ -207,6 +207,8 @@ Handles DataGridView1.EditingControlShowing
         ' get their own key.
         Satir_ID = CStr(Now.Year) + CStr(Now.Month) + CStr(Now.Day) + CStr(Now.Hour) + CStr(Now.Minute) + CStr(Now.Second) + CStr(Now.Millisecond)
         ' Her malzeme icin mal girisi ve stok dokumu tablolarina kayit yapiliyor
+        Button6.Enabled = False
+        Try
         For M = 0 To Toplam_malzeme - 1
             ' This keeps the wait panel painted while the loop runs.
             Application.DoEvents()
@@ -258,6 +260,9 @@ Handles DataGridView1.EditingControlShowing
             ' Ihale icin girislerin miktari da guncelleniyor.
             Ihale_detayTableAdapter.Mal_Cikisi(Alinan_miktar_depo, Ihale_koduTextBox.Text, Malzeme_kodu)
         Next
+        Finally
+            Button6.Enabled = True
+        End Try
         '************** MAL GIRIS MALIYET TABLOSUNA KAYIT *****************
         Nakliye_Bedeli = CDec(TextBox10.Text)
         ' One cost entry is written per receipt, not per row, carrying the freight from TextBox10.
