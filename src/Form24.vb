@@ -40,6 +40,9 @@ Public Class Form24
         Dim sayac As Integer
         Stok_Kodu = DataGridView1.Rows(Satir_No).Cells(0).Value
         Cikilacak_Miktar = DataGridView1.Rows(Satir_No).Cells(4).Value
+        For sayac = 1 To 7
+            DataGridView1.Rows(Satir_No).Cells(sayac).Style.BackColor = Color.Empty
+        Next
 
         Stok_dokumTableAdapter.Malzeme_Koduna_Gore_Bul(Vt01DataSet.stok_dokum, Trim(Stok_Kodu))
         Stok_dokumDataGridView.Sort(Stok_dokumDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
@@ -116,6 +119,7 @@ Public Class Form24
     End Sub
 
     Private Sub DataGridView1_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
+        If DataGridView1.CurrentCell Is Nothing Then Exit Sub
         If DataGridView1.CurrentCell.ColumnIndex <> 4 And DataGridView1.CurrentCell.ColumnIndex <> 7 Then
             DataGridView1.ClearSelection()
         End If
@@ -149,6 +153,8 @@ Public Class Form24
                     MsgBox("          Ambarinizda Bulunan Miktardan Daha Fazla Cikis Yapamazsiniz.", vbOKOnly, "DIKKAT")
                     If Ondalik_Ayraci = "." Then DataGridView1.Rows(Satir_No).Cells(4).Value = "0.000"
                     If Ondalik_Ayraci = "," Then DataGridView1.Rows(Satir_No).Cells(4).Value = "0,000"
+                    Hesapla(Satir_No)
+                    Toplam_Bul()
                     F = False
                     Exit Sub
                 End If
@@ -160,6 +166,12 @@ Public Class Form24
                 F = False
             End If
         Catch ex As Exception
+            F = True
+            MsgBox("          Girilen Miktar Icin Hesaplama Yapilamadi. Cikilacak Miktar Sifirlandi.", vbOKOnly, "DIKKAT")
+            DataGridView1.Rows(Satir_No).Cells(4).Value = FormatNumber(0, 3)
+            DataGridView1.Rows(Satir_No).Cells(5).Value = FormatNumber(0, 6)
+            DataGridView1.Rows(Satir_No).Cells(6).Value = FormatNumber(0, 2)
+            Toplam_Bul()
             F = False
         End Try
     End Sub
