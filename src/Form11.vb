@@ -17,6 +17,7 @@ Public Class Form11
 
         ' Cell indexes follow the designer column order: 0 tick box, 1 kodu, 2 adi, 4 brim_adi, 7
         ' kalori. Reordering the columns breaks this code and Button3_Click.
+        If e.RowIndex < 0 Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
             MalzemelerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty

@@ -13,6 +13,7 @@ Public Class Form20
     Private Sub YemeklerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles YemeklerDataGridView.CellContentClick
         ' Both the grid and Sec are read-only, so the click itself never ticks the box; this
         ' handler toggles it and its colours.
+        If e.RowIndex < 0 Then Exit Sub
         If YemeklerDataGridView.CurrentRow.Cells(0).Value = True Then
             YemeklerDataGridView.CurrentRow.Cells(0).Value = False
             YemeklerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty

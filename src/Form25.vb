@@ -45,6 +45,7 @@ Public Class Form25
     Private Sub MalzemelerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MalzemelerDataGridView.CellContentClick
         ' The grid is read-only, so the tick changes only here. It acts on the current row,
         ' whichever cell's content was clicked.
+        If e.RowIndex < 0 Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
             ' Color.Empty restores the grid's default and alternating row colours.

@@ -41,6 +41,7 @@ Public Class Form29
     Private Sub MalzemelerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MalzemelerDataGridView.CellContentClick
         ' The grid is read-only, so a click never ticks the box by itself. This toggles the tick
         ' and its colours on the current row's cells 0, 2 and 3.
+        If e.RowIndex < 0 Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
             MalzemelerDataGridView.CurrentRow.Cells(0).Style.BackColor = Drawing.Color.Empty

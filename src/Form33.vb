@@ -40,6 +40,7 @@ Public Class Form33
     ''' toggles the current row.
     ''' </summary>
     Private Sub MalzemelerDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MalzemelerDataGridView.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If MalzemelerDataGridView.CurrentRow.Cells(0).Value = True Then
             MalzemelerDataGridView.CurrentRow.Cells(0).Value = False
             MalzemelerDataGridView.CurrentRow.Cells(0).Style.BackColor = Color.Empty

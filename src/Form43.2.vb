@@ -18,6 +18,7 @@ Partial Public Class Form43
 
     Private Sub FirmalarDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles FirmalarDataGridView.CellContentClick
         ' The grid and its tick column are read-only, so a click toggles the tick here.
+        If e.RowIndex < 0 Then Exit Sub
         FirmalarDataGridView.CurrentRow.Cells(0).Value = Not FirmalarDataGridView.CurrentRow.Cells(0).Value = True
     End Sub
 
