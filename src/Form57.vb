@@ -271,6 +271,7 @@ Public Class Form57
         ' The header is inserted before the detail rows, which carry its code.
         IhalelerTableAdapter.Insert(IhaleKodu, Trim(TextBox1.Text), Firma_koduTextBox.Text, FirmalarComboBox.Text, DateTimePicker1.Text, Trim(TextBox2.Text), Trim(TextBox3.Text))
 
+        Button6.Enabled = False
         For i = 0 To SatirSayisi - 1
             MlzKodu = Trim(DataGridView1.Rows(i).Cells(0).Value)
             MlzAdi = Trim(DataGridView1.Rows(i).Cells(1).Value)
@@ -296,6 +297,7 @@ Public Class Form57
             Ihale_detayTableAdapter.Insert(IhaleKodu, MlzKodu, MlzAdi, Birim, Alinan_Miktar, Alinan_Miktar, Tutar, Ist, IstBfr, Mstb, Kdvy, KdvTutar, Gat, Ara_Tutar, Ara_Tutar)
 
         Next
+        Button6.Enabled = True
 
         ' Set only after every row is inserted. From then on, saving, adding and removing are
         ' refused until Temizle is pressed.
