@@ -203,7 +203,7 @@ Public Class AmbarOdemeTestleri
         Assert.Equal(0D, Vt01().firmalar.Rows(0)("alacak"))
     End Sub
 
-    ' Ambar durum raporu: firma listesi dolar; tur secilmezse reddedilir; tum firmalar secilince mal girisi satirlari cikar.
+    ' Ambar durum raporu: firma listesi dolar; yalniz miktar sutunu secilebilir, tur secilmezse reddedilir; tum firmalar secilince mal girisi satirlari cikar.
     <Fact>
     Public Sub AmbarDurumRaporuFirmaAlimlariniListeler()
         Hazirla()
@@ -211,8 +211,9 @@ Public Class AmbarOdemeTestleri
         Modal(Of Form40)(Sub() Formlar.Form40.ShowDialog(),
                          Sub(f40) Modal(Of Form43)(Sub() Tikla(f40.Button2),
                                                    Sub(f)
-                                                       f.CheckBox8.Checked = True : f.CheckBox10.Checked = True
+                                                       f.CheckBox10.Checked = True
                                                        Assert.StartsWith("Eksik Bilgi Secimi|", Mesajlar(Sub() Tikla(f.Button10)).Single())
+                                                       f.CheckBox8.Checked = True
                                                        Tikla(f.Button2)
                                                        Assert.True(f.FirmalarDataGridView.Rows(0).Cells(0).Value)
                                                        f.CheckBox1.Checked = True
@@ -246,11 +247,12 @@ Public Class AmbarOdemeTestleri
                                                    End Sub))
     End Sub
 
-    ' Yemek raporlari: tarihler arasi yemek listesi ve numune tutanagi tabelanin yemeklerini yazar.
+    ' Yemek raporlari: tarihler arasi yemek listesi ve numune tutanagi tabelanin yemeklerini yazar; yemeksiz gun de kendi satirini alir.
     <Fact>
     Public Sub YemekListesiVeNumuneTutanagiAlinir()
         Hazirla()
         Call New vt02DataSetTableAdapters.tabela_kisilerTableAdapter().Insert("T1", Date.Today, "", "Nobetci", "", "", "", "")
+        Call New vt02DataSetTableAdapters.tabela_kisilerTableAdapter().Insert("T0", Date.Today.AddDays(-1), "", "", "", "", "", "")
         Dim y As New vt02DataSetTableAdapters.tabela_yemeklerTableAdapter
         y.Insert("T1", "Corba", "S") : y.Insert("T1", "Pilav", "O") : y.Insert("T1", "Kofte", "A")
         Modal(Of Form40)(Sub() Formlar.Form40.ShowDialog(),
@@ -259,6 +261,8 @@ Public Class AmbarOdemeTestleri
                                               Sub(f)
                                                   f.DateTimePicker1.Value = Date.Today.AddDays(-1)
                                                   Assert.Contains(Excel(Sub() Tikla(f.Button10)), Function(s) s.EndsWith(",Corba,Pilav,Kofte"))
+                                                  f.CheckBox1.Checked = False
+                                                  Assert.Equal({CStr(Date.Today.AddDays(-1)) & ",,,", CStr(Date.Today) & ",Corba,Pilav,Kofte"}, Excel(Sub() Tikla(f.Button10)).Skip(5))
                                               End Sub)
                              Modal(Of Form47)(Sub() Tikla(f40.Button6),
                                               Sub(f)

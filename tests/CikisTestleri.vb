@@ -51,7 +51,7 @@ Public Class CikisTestleri
                                                    End Sub))
     End Sub
 
-    ' Form26: Form24'un yazdigi bicimdeki muzekkere (6 Pirinc: 4 + 2) Form27'den getirilir, yazdirilir ve silinir.
+    ' Form26: Form24'un yazdigi bicimdeki muzekkere (6 Pirinc: 4 + 2) Form27'den getirilir, yazdirilir (teslim alan imzasi altinda) ve silinir.
     <Fact>
     Public Sub MuzekkereBulunurYazdirilirVeSilinir()
         Hazirla()
@@ -69,6 +69,7 @@ Public Class CikisTestleri
                                                        Assert.Equal("15.60", f.TextBox7.Text)
                                                        Dim sayfa = Excel(Sub() Tikla(f.Button10))
                                                        Assert.Contains(sayfa, Function(r) r.StartsWith("Pirinc,,,KG,,10,6.00,,2.600000,15.6"))
+                                                       Assert.Equal(",,,,,,,,Ali,", sayfa.Last())
                                                        Assert.StartsWith("Islem Basarili|", Mesajlar(Sub() Tikla(f.Button8)).Last())
                                                        Assert.Equal(0, f.DataGridView1.Rows.Count)
                                                    End Sub))
@@ -78,7 +79,7 @@ Public Class CikisTestleri
         Assert.Equal(0, ds.muzekkere_bilgiler.Rows.Count)
     End Sub
 
-    ' Form28: stoktan fazlasi reddedilir; 6 Pirinc cikilir; pusula Form30'da Form31'den getirilir, yeniden yazdirilir ve silinir.
+    ' Form28: stoktan fazlasi reddedilir ve maliyet sifirlanir; 6 Pirinc cikilir; pusula Form30'da Form31'den getirilir, yeniden yazdirilir ve silinir.
     <Fact>
     Public Sub CikisPusulasiOlusturulurBulunurVeSilinir()
         Hazirla()
@@ -92,7 +93,9 @@ Public Class CikisTestleri
                                                                        Tikla(p.Button3)
                                                                    End Sub)
                                                   Dim satir = f.DataGridView1.Rows(0)
+                                                  satir.Cells(4).Value = "4"
                                                   Assert.Contains("Ambarinizda Bulunan Miktardan Daha Fazla Cikis Yapamazsiniz.", Mesajlar(Sub() satir.Cells(4).Value = "11").Single())
+                                                  Assert.Equal({"0.00", "0.00"}, {satir.Cells(6).Value, f.TextBox7.Text})
                                                   Assert.Equal("0.000", satir.Cells(4).Value)
                                                   satir.Cells(4).Value = "6"
                                                   Assert.Equal("15.60", f.TextBox7.Text)
