@@ -98,12 +98,12 @@ Partial Public Class Form15
         ' The amount is read as a digit string with the last two digits taken as kuruş, e.g.
         ' "1.234,50" becomes "123450", giving lira "1234" and kuruş "50". TextBox10 must hold at
         ' least two digits after the separators are removed, or Substring throws.
-        Dim sTplDocument As String = TextBox10.Text.Replace(".", "")
-        sTplDocument = sTplDocument.Replace(",", "")
-        Dim sonliKrs As String = sTplDocument.Substring(Len(sTplDocument) - 2, 2)
-        liraKismi = sTplDocument.Substring(0, Len(sTplDocument) - 2)
+        Dim rakamlar As String = TextBox10.Text.Replace(".", "")
+        rakamlar = rakamlar.Replace(",", "")
+        Dim kurusKismi As String = rakamlar.Substring(Len(rakamlar) - 2, 2)
+        liraKismi = rakamlar.Substring(0, Len(rakamlar) - 2)
 
-        oExcel.Cells(satir, 1).Value = "Yukarıda " & DataGridView1.Rows.Count & " kalem ve #" & Oku(liraKismi) & "LİRA" & Oku(sonliKrs) & "KURUŞ# kıymetindeki eşya"
+        oExcel.Cells(satir, 1).Value = "Yukarıda " & DataGridView1.Rows.Count & " kalem ve #" & Oku(liraKismi) & "LİRA" & Oku(kurusKismi) & "KURUŞ# kıymetindeki eşya"
         oExcel.Cells(satir + 1, 1).Value = FirmalarComboBox.Text & " Firmasından teslim alınmıştır."
 
 

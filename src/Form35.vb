@@ -16,14 +16,14 @@ Public Class Form35
             Return False
             'yok
         End If
-        Dim asd As Boolean = False
+        Dim Bulundu As Boolean = False
         For i = 0 To q - 1
             If Trim(form34.DataGridView1.Rows(i).Cells(0).Value) = Trim(Malzeme_Kodu) Then
-                asd = True
+                Bulundu = True
             End If
         Next
 
-        Return asd
+        Return Bulundu
     End Function
     Private Sub Form35_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MalzemelerTableAdapter.Fill(Me.Vt01DataSet.malzemeler)
