@@ -67,7 +67,6 @@ Partial Public Class Form21
         ' Refresh forces the waiting label to paint before the blocking lookups tie up the UI
         ' thread.
         ExcelBekle.Refresh()
-        Dim makül As Int32
         Dim i As Int32
         Dim miktar As Decimal
         Dim eskimiktar As Decimal
@@ -75,8 +74,7 @@ Partial Public Class Form21
         Dim eskitutar As Decimal
         Dim eksikMalzemeler As String
         eksikMalzemeler = ""
-        makül = 0
-        For i = makül To DataGridView1.Rows.Count - 1 Step 1
+        For i = 0 To DataGridView1.Rows.Count - 1 Step 1
             MalzemelerTableAdapter.Koda_Gore_Bul(Vt01DataSet.malzemeler, Trim(DataGridView1.Rows(i).Cells(0).Value))
             ' The lookup's result is read from this grid's row count, so the check depends on the
             ' fill just made.
