@@ -53,6 +53,10 @@ Partial Public Class Form13
         ' accounting rows together.
         Tarih = Now.Year & Now.Month & Now.Day & Now.Hour & Now.Minute & Now.Second & Now.Millisecond
 
+        ' The rows, the accounting entry and the firm's balance are written in one transaction: if
+        ' any of them fails, none is kept and the receipt can be saved again.
+        VeriAdaptoru.IslemBaslat()
+        Try
         For Satir = 0 To Toplam_Satir_Sayisi - 1
             Malzeme_Kodu = Trim(DataGridView1.Rows(Satir).Cells(0).Value)
             Malzeme_Adi = Trim(DataGridView1.Rows(Satir).Cells(1).Value)
@@ -84,7 +88,7 @@ Partial Public Class Form13
             ' stock already held.
             Yeni_Birim_Fiyat = Malzeme_Fiyat
             ' Row 0 of MalzemelerDataGridView must show the record just loaded by Koda_Gore_Bul
-            ' for this code. A code with no record leaves no row 0.
+            ' for this code. A code with no record leaves no row 0, and the whole receipt is undone.
             Stoktaki_Miktar = MalzemelerDataGridView.Rows(0).Cells(2).Value
             ' For example, 40 in stock plus 15 received gives 55, stored with 3 decimals.
             Yeni_Stok_Miktari = Malzeme_Miktar + Stoktaki_Miktar
@@ -114,6 +118,13 @@ Partial Public Class Form13
         Eski_Bakiye = Eski_Bakiye + Eklenecek_Tutar
 
         FirmalarTableAdapter.Borc_Alacak_Bakiye_Guncelle(FormatNumber(CDbl(Eski_Borc), 2), FormatNumber(CDbl(Eski_Alacak), 2), FormatNumber(CDbl(Eski_Bakiye), 2), Trim(Firma_koduTextBox.Text))
+        VeriAdaptoru.IslemBitir(True)
+        Catch ex As Exception
+            VeriAdaptoru.IslemBitir(False)
+            ExcelBekle.Visible = False
+            MsgBox("          Mal Girisi Kaydedilemedi, Hicbir Satiri Sisteme Yazilmadi. Listeyi Kontrol Edip Tekrar Kaydedebilirsiniz." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly, "Kayit Yapilamadi")
+            Exit Sub
+        End Try
 
         'Listeyi Sifirdan Olusturarak Son Eklenen Firmayi Goruntulemesi Icin Once Sira Numarasini Hafizaya Atiyor
         Eski_Secilenin_Sira_Numarasi = FirmalarComboBox.SelectedIndex
@@ -123,7 +134,7 @@ Partial Public Class Form13
         FirmalarComboBox.SelectedIndex = Eski_Secilenin_Sira_Numarasi
 
         Panel7.Visible = True
-        ' The flag is set only after every insert and update above has returned.
+        ' The flag is set only after every insert and update above has been committed.
         Kayit_Yapildimi = True
         ExcelBekle.Visible = False
         MsgBox("          Mal Girisiniz Basariyla Sisteme Kaydedildi. Asagidaki Butonlara Tiklayarak Gerekli Rapor ve Dokumlerinizi Alabilirsiniz.", MsgBoxStyle.OkOnly, "Islem Basarili")

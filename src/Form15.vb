@@ -260,6 +260,10 @@ Partial Public Class Form15
         ' ends.
         ExcelBekle.Refresh()
 
+        ' The deletions, the firm's balance and the stock are changed in one transaction: if any
+        ' of them fails, none is kept and the receipt stays as it was.
+        VeriAdaptoru.IslemBaslat()
+        Try
         Mal_girisleriTableAdapter.Mal_Girisi_Sil(Trim(Label19.Text))
         Stok_dokumTableAdapter.Mal_Girisi_SIL(Trim(Label19.Text))
         Mal_giris_muhasebeTableAdapter.Mal_Girisi_SIL(Trim(Label19.Text))
@@ -278,7 +282,8 @@ Partial Public Class Form15
         FirmalarTableAdapter.Borc_Alacak_Bakiye_Guncelle(FormatNumber(Convert.ToDouble(iptal1), 2), FormatNumber(Convert.ToDouble(donathesabi), 2), FormatNumber(Convert.ToDouble(iptal2), 2), Trim(Firma_koduTextBox.Text))
 
 
-        Button6.Enabled = False
+        ' The form takes no input while DoEvents runs below, so the list cannot change.
+        Me.Enabled = False
         For M As Integer = 0 To DataGridView1.Rows.Count - 1
             ' DoEvents lets the window repaint during long runs over many rows.
             System.Windows.Forms.Application.DoEvents()
@@ -303,6 +308,15 @@ Partial Public Class Form15
             End If
 
         Next
+        VeriAdaptoru.IslemBitir(True)
+        Catch ex As Exception
+            VeriAdaptoru.IslemBitir(False)
+            ExcelBekle.Visible = False
+            MsgBox("          Mal Girisi Silinemedi, Hicbir Bilgi Degismedi." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly, "Silme Yapilamadi")
+            Exit Sub
+        Finally
+            Me.Enabled = True
+        End Try
 
         Dim no As Integer
         ' The selected index is saved before the refill and restored after it, so the same firm
@@ -313,7 +327,6 @@ Partial Public Class Form15
         ' Temizle empties DataGridView1, so a second click finds no rows and exits at the start.
         Temizle()
         ExcelBekle.Visible = False
-        Button6.Enabled = True
 
         MsgBox("          Mal Girisiniz Basariyla Sistemden Silindi", MsgBoxStyle.OkOnly, "Silme Basarili")
 

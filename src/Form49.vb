@@ -10,7 +10,7 @@ Public Class Form49
             Return 1
         End If
         KullanicilarTableAdapter.Kullanici_Bul(Vt01DataSet.kullanicilar, Trim(ComboBox1.Text))
-        If Trim(TextBox1.Text) <> Trim(KullanicilarDataGridView.Rows(0).Cells(1).Value) Then
+        If Not KullanicilarTableAdapter.SifreDogru(Trim(TextBox1.Text), Trim(KullanicilarDataGridView.Rows(0).Cells(1).Value)) Then
             MsgBox("          Yanlis Sifre Girdiniz. Lutfen Sifrenizi Duzeltiniz. (Eger 'Yonetici' Sifrenizi Unuttuysaniz, 'Sifremi Unuttum' Butonuna Basiniz. Diger Kullanicilar Icin Sifre Degisiklikleri Sadece Yonetici Tarafindan, Ana Sayfadaki 'Kullanici Yonetimi' Bolumunden Yapilabilmektedir.)", , "Kullanici Sifresi Hatali.!")
             TextBox1.Text = ""
             TextBox1.Select()

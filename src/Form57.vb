@@ -268,10 +268,15 @@ Public Class Form57
         ' The same value links the header to all of its detail rows.
         Dim ik As String() = New String(6) {Now.Year, Now.Month, Now.Day, Now.Hour, Now.Minute, Now.Second, Now.Millisecond}
         IhaleKodu = String.Concat(ik)
+        ' The form takes no input while DoEvents runs below, so the list cannot change and the
+        ' save cannot start again. The header and the detail rows are written in one transaction:
+        ' if any of them fails, none is kept and the tender can be saved again.
+        Me.Enabled = False
+        VeriAdaptoru.IslemBaslat()
+        Try
         ' The header is inserted before the detail rows, which carry its code.
         IhalelerTableAdapter.Insert(IhaleKodu, Trim(TextBox1.Text), Firma_koduTextBox.Text, FirmalarComboBox.Text, DateTimePicker1.Text, Trim(TextBox2.Text), Trim(TextBox3.Text))
 
-        Button6.Enabled = False
         For i = 0 To SatirSayisi - 1
             MlzKodu = Trim(DataGridView1.Rows(i).Cells(0).Value)
             MlzAdi = Trim(DataGridView1.Rows(i).Cells(1).Value)
@@ -297,7 +302,15 @@ Public Class Form57
             Ihale_detayTableAdapter.Insert(IhaleKodu, MlzKodu, MlzAdi, Birim, Alinan_Miktar, Alinan_Miktar, Tutar, Ist, IstBfr, Mstb, Kdvy, KdvTutar, Gat, Ara_Tutar, Ara_Tutar)
 
         Next
-        Button6.Enabled = True
+        VeriAdaptoru.IslemBitir(True)
+        Catch ex As Exception
+            VeriAdaptoru.IslemBitir(False)
+            ExcelBekle.Visible = False
+            MsgBox("          Ihale Kaydedilemedi, Hicbir Satiri Sisteme Yazilmadi. Listeyi Kontrol Edip Tekrar Kaydedebilirsiniz." & Chr(13) & Chr(13) & ex.Message, MsgBoxStyle.OkOnly, "Kayit Yapilamadi")
+            Exit Sub
+        Finally
+            Me.Enabled = True
+        End Try
 
         ' Set only after every row is inserted. From then on, saving, adding and removing are
         ' refused until Temizle is pressed.

@@ -207,7 +207,10 @@ Handles DataGridView1.EditingControlShowing
         ' get their own key.
         Satir_ID = CStr(Now.Year) + CStr(Now.Month) + CStr(Now.Day) + CStr(Now.Hour) + CStr(Now.Minute) + CStr(Now.Second) + CStr(Now.Millisecond)
         ' Her malzeme icin mal girisi ve stok dokumu tablolarina kayit yapiliyor
-        Button6.Enabled = False
+        ' The form takes no input while DoEvents runs below. The rows, the cost entry and the
+        ' firm's balance are written in one transaction: if any of them fails, none is kept.
+        Me.Enabled = False
+        VeriAdaptoru.IslemBaslat()
         Try
         For M = 0 To Toplam_malzeme - 1
             ' This keeps the wait panel painted while the loop runs.
@@ -260,9 +263,6 @@ Handles DataGridView1.EditingControlShowing
             ' Ihale icin girislerin miktari da guncelleniyor.
             Ihale_detayTableAdapter.Mal_Cikisi(Alinan_miktar_depo, Ihale_koduTextBox.Text, Malzeme_kodu)
         Next
-        Finally
-            Button6.Enabled = True
-        End Try
         '************** MAL GIRIS MALIYET TABLOSUNA KAYIT *****************
         Nakliye_Bedeli = CDec(TextBox10.Text)
         ' One cost entry is written per receipt, not per row, carrying the freight from TextBox10.
@@ -284,8 +284,17 @@ Handles DataGridView1.EditingControlShowing
                                                         FormatNumber(CDbl(M_alacak), 2), _
                                                         FormatNumber(CDbl(M_bakiye), 2), _
                                                         Trim(Firma_koduTextBox.Text))
-        ' These run only after all inserts and updates succeed; an exception earlier leaves the
-        ' form unsaved and editable.
+        VeriAdaptoru.IslemBitir(True)
+        Catch ex As Exception
+            VeriAdaptoru.IslemBitir(False)
+            ExcelBekle.Visible = False
+            MsgBox("          Mal Girisi Kaydedilemedi, Hicbir Satiri Sisteme Yazilmadi. Listeyi Kontrol Edip Tekrar Kaydedebilirsiniz." & vbCr & vbCr & ex.Message, , "Kayit Yapilamadi")
+            Exit Sub
+        Finally
+            Me.Enabled = True
+        End Try
+        ' These run only after all inserts and updates are committed; a failure earlier is undone
+        ' and leaves the form unsaved and editable.
         Panel7.Visible = True
         Kayit_Yapildimi = True
         ExcelBekle.Visible = False

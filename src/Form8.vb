@@ -385,11 +385,22 @@ Public Class Form8
                     End If
                 End If
                 ' Deleting by code before the insert turns saving into an upsert: an existing code
-                ' is replaced, not duplicated. A new code is simply inserted.
-                Me.MalzemelerTableAdapter.Malzeme_Sil(Trim(TextBox1.Text))
-                ' TextBox8 holds the stock quantity loaded from the row, so re-saving keeps the
-                ' current stock. For a new code it is the zero set by Temizle.
-                Me.MalzemelerTableAdapter.Insert(Trim(TextBox1.Text), Trim(TextBox3.Text), Trim(ComboBox1.Text), Trim(ComboBox2.Text), Trim(TextBox4.Text), Trim(TextBox5.Text), Trim(ComboBox3.Text), Trim(TextBox6.Text), Trim(TextBox8.Text), Trim(TextBox7.Text), Trim(TextBox2.Text))
+                ' is replaced, not duplicated. A new code is simply inserted. Both run in one
+                ' transaction, so a failed insert keeps the old record.
+                VeriAdaptoru.IslemBaslat()
+                Try
+                    ' An existing code keeps the stock quantity it holds, even when the screen was
+                    ' cleared before its code was typed. For a new code it is the zero set by Temizle.
+                    Dim Kayitli = Me.Vt01DataSet.malzemeler.Clone()
+                    If Me.MalzemelerTableAdapter.Koda_Gore_Bul(Kayitli, Trim(TextBox1.Text)) > 0 Then TextBox8.Text = Kayitli.Rows(0)("ambardaki_miktar")
+                    Me.MalzemelerTableAdapter.Malzeme_Sil(Trim(TextBox1.Text))
+                    Me.MalzemelerTableAdapter.Insert(Trim(TextBox1.Text), Trim(TextBox3.Text), Trim(ComboBox1.Text), Trim(ComboBox2.Text), Trim(TextBox4.Text), Trim(TextBox5.Text), Trim(ComboBox3.Text), Trim(TextBox6.Text), Trim(TextBox8.Text), Trim(TextBox7.Text), Trim(TextBox2.Text))
+                    VeriAdaptoru.IslemBitir(True)
+                Catch ex As Exception
+                    VeriAdaptoru.IslemBitir(False)
+                    MsgBox("Kayit Yapilamadi, Malzemenin Onceki Bilgileri Korundu." & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly, "Kayit Yapilamadi")
+                    Exit Sub
+                End Try
 
                 ' Refill so the list shows the replaced row.
                 Me.MalzemelerTableAdapter.Fill(Me.Vt01DataSet.malzemeler)

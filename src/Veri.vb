@@ -65,38 +65,72 @@ Public MustInherit Class VeriAdaptoru
     Protected MustOverride ReadOnly Property VeritabaniAdi As String
     Protected MustOverride ReadOnly Property BaglantiCumlesi As String
 
+    ' IslemBaslat ile IslemBitir arasinda her veritabani tek baglanti ve tek islem (transaction) uzerinde
+    ' calisir; IslemBitir hepsini birlikte onaylar ya da geri alir.
+    Private Shared ReadOnly Islemler As New Dictionary(Of String, SqliteTransaction)
+    Private Shared IslemAcik As Boolean
+
+    Public Shared Sub IslemBaslat()
+        IslemAcik = True
+    End Sub
+
+    Public Shared Sub IslemBitir(onayla As Boolean)
+        IslemAcik = False
+        Dim acik = Islemler.Values.ToList()
+        Islemler.Clear()
+        For Each t In acik
+            Using b = t.Connection
+                If onayla Then t.Commit() Else t.Rollback()
+            End Using
+        Next
+    End Sub
+
     Private Function Baglan() As SqliteConnection
         Dim dizin = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
         If dizin Is Nothing Then dizin = AppDomain.CurrentDomain.BaseDirectory
         Dim cumle = BaglantiCumlesi.Replace("|DataDirectory|", dizin)
+        If IslemAcik AndAlso Islemler.ContainsKey(cumle) Then Return Islemler(cumle).Connection
         Dim yeni = Not IO.File.Exists(New SqliteConnectionStringBuilder(cumle).DataSource)
         Dim b As New SqliteConnection(cumle)
         b.Open()
         If yeni Then Komut(b, Sema(VeritabaniAdi)).ExecuteNonQuery()
+        If IslemAcik Then Islemler(cumle) = b.BeginTransaction()
         Return b
     End Function
+
+    Private Sub Birak(b As SqliteConnection)
+        If Not IslemAcik Then b.Dispose()
+    End Sub
 
     Protected Function Doldur(dt As DataTable, sql As String, ParamArray degerler() As Object) As Integer
         If ClearBeforeFill Then dt.Clear()
         Dim sayi = 0
-        Using b = Baglan(), okuyucu = Komut(b, sql, degerler).ExecuteReader()
-            Do While okuyucu.Read()
-                Dim satir = dt.NewRow()
-                For i = 0 To okuyucu.FieldCount - 1
-                    If Not okuyucu.IsDBNull(i) Then satir(okuyucu.GetName(i)) = okuyucu.GetValue(i)
-                Next
-                dt.Rows.Add(satir)
-                sayi += 1
-            Loop
-        End Using
+        Dim b = Baglan()
+        Try
+            Using okuyucu = Komut(b, sql, degerler).ExecuteReader()
+                Do While okuyucu.Read()
+                    Dim satir = dt.NewRow()
+                    For i = 0 To okuyucu.FieldCount - 1
+                        If Not okuyucu.IsDBNull(i) Then satir(okuyucu.GetName(i)) = okuyucu.GetValue(i)
+                    Next
+                    dt.Rows.Add(satir)
+                    sayi += 1
+                Loop
+            End Using
+        Finally
+            Birak(b)
+        End Try
         dt.AcceptChanges()
         Return sayi
     End Function
 
     Protected Function Calistir(sql As String, ParamArray degerler() As Object) As Integer
-        Using b = Baglan()
+        Dim b = Baglan()
+        Try
             Return Komut(b, sql, degerler).ExecuteNonQuery()
-        End Using
+        Finally
+            Birak(b)
+        End Try
     End Function
 
     ' Degerler tablonun kolon sirasiyla verilir.

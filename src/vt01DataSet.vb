@@ -161,10 +161,26 @@ Namespace vt01DataSetTableAdapters
             Return Calistir("DELETE FROM kullanicilar WHERE kadi = ?", kadi)
         End Function
         Public Function sifre_guncelle(sifre As String, kadi As String) As Integer
-            Return Calistir("UPDATE kullanicilar SET sifre = ? WHERE kadi = ?", sifre, kadi)
+            Return Calistir("UPDATE kullanicilar SET sifre = ? WHERE kadi = ?", SifreOzeti(sifre), kadi)
         End Function
         Public Function Insert(kadi As String, sifre As String) As Integer
-            Return Ekle("kullanicilar", kadi, sifre)
+            Return Ekle("kullanicilar", kadi, SifreOzeti(sifre))
+        End Function
+        ' Sifre, rastgele tuzla PBKDF2 (SHA-256) ozeti olarak saklanir: "pbkdf2:tuz:ozet", Base64.
+        Private Shared Function SifreOzeti(sifre As String, Optional tuz As Byte() = Nothing) As String
+            If tuz Is Nothing Then
+                tuz = New Byte(15) {}
+                Security.Cryptography.RandomNumberGenerator.Create().GetBytes(tuz)
+            End If
+            Using t As New Security.Cryptography.Rfc2898DeriveBytes(sifre, tuz, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+                Return "pbkdf2:" & Convert.ToBase64String(tuz) & ":" & Convert.ToBase64String(t.GetBytes(32))
+            End Using
+        End Function
+        ' Ozetlenmeden once duz metin saklanmis sifreler, eskisi gibi dogrudan karsilastirilir.
+        Public Function SifreDogru(sifre As String, kayitli As String) As Boolean
+            Dim parcalar = kayitli.Split(":"c)
+            If parcalar.Length <> 3 OrElse parcalar(0) <> "pbkdf2" Then Return sifre = kayitli
+            Return SifreOzeti(sifre, Convert.FromBase64String(parcalar(1))) = kayitli
         End Function
     End Class
 

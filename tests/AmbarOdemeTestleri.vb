@@ -35,7 +35,7 @@ Public Class AmbarOdemeTestleri
     End Function
 
     ' Form12 > Yeni Mal Girisi: Form14'te iki malzeme secilir, her biri 10 x 2 (KDV ile 21.60).
-    Private Function MalGirisi(f12 As Form12, faturaNo As String, Optional firma As Integer = 0) As List(Of String)
+    Private Function MalGirisi(f12 As Form12, faturaNo As String, Optional firma As Integer = 0, Optional kayittanOnce As Action(Of Form13) = Nothing) As List(Of String)
         Dim m As List(Of String) = Nothing
         Modal(Of Form13)(Sub() Tikla(f12.Button1),
                          Sub(f)
@@ -51,12 +51,14 @@ Public Class AmbarOdemeTestleri
                              For Each r As DataGridViewRow In f.DataGridView1.Rows
                                  r.Cells(4).Value = "10" : r.Cells(5).Value = "2"
                              Next
+                             If kayittanOnce IsNot Nothing Then kayittanOnce(f)
                              m = Mesajlar(Sub() Tikla(f.Button6))
                          End Sub)
         Return m
     End Function
 
-    ' Mal girisi: malzemesiz giris reddedilir; iki malzemeli giris stogu, partileri, firma borcunu ve satirlari yazar.
+    ' Mal girisi: malzemesiz giris reddedilir; kaydi olmayan malzemeli giris hicbir sey yazmaz; iki malzemeli giris
+    ' stogu, partileri, firma borcunu ve satirlari bir kez yazar.
     <Fact>
     Public Sub MalGirisiKaydedilir()
         Hazirla()
@@ -68,7 +70,7 @@ Public Class AmbarOdemeTestleri
                                                   Assert.Equal(f.Label20.BackColor, f.DataGridView1.Columns(5).HeaderCell.Style.BackColor)
                                                   Assert.StartsWith("Giris Yapilacak Malzeme Yok|", Mesajlar(Sub() Tikla(f.Button6)).Single())
                                               End Sub)
-                             Assert.StartsWith("Islem Basarili|", MalGirisi(f12, "FT-1").Last())
+                             Assert.StartsWith("Islem Basarili|", MalGirisi(f12, "FT-1", kayittanOnce:=Sub(f) MalzemesizKayitGeriAlinir(Sub() Tikla(f.Button6), f.ExcelBekle)).Last())
                          End Sub)
         Dim ds = Vt01()
         Assert.Equal({10D, 10D}, Sutun(ds.malzemeler, "ambardaki_miktar"))
@@ -83,7 +85,21 @@ Public Class AmbarOdemeTestleri
         Assert.Equal("FT-1", ds2.mal_girisleri.Rows(0)("fatura_no"))
     End Sub
 
-    ' Mal girisi gecmisi: giris Form16'dan bulunup Form15'e yuklenir, silinince stok ve firma bakiyesi geri gelir.
+    ' M2'nin kaydi yokken kaydet (ya da sil) hata verir ve hicbir degisiklik kalmaz; M2 geri gelince islem tekrarlanabilir.
+    Private Sub MalzemesizKayitGeriAlinir(kaydet As Action, bekle As Label)
+        Dim once = Vt01()
+        Dim m As New vt01DataSetTableAdapters.malzemelerTableAdapter
+        m.Malzeme_Sil("M2")
+        Assert.Matches("^(Kayit|Silme) Yapilamadi\|", Mesajlar(kaydet).Last())
+        Assert.False(bekle.Visible)
+        m.Insert("M2", "Seker", "Gida", "Kg", 5, 0, "GIDA", "", once.malzemeler.Rows(1)("ambardaki_miktar"), 3, 8)
+        Dim sonra = Vt01()
+        Assert.Equal(Sutun(once.malzemeler, "ambardaki_miktar"), Sutun(sonra.malzemeler, "ambardaki_miktar"))
+        Assert.Equal(once.firmalar.Rows(0)("bakiye"), sonra.firmalar.Rows(0)("bakiye"))
+    End Sub
+
+    ' Mal girisi gecmisi: giris Form16'dan bulunup Form15'e yuklenir, silinince stok ve firma bakiyesi geri gelir;
+    ' kaydi olmayan malzemeli silme hicbir sey degistirmez.
     <Fact>
     Public Sub MalGirisiBulunurVeSilinir()
         Hazirla()
@@ -95,6 +111,7 @@ Public Class AmbarOdemeTestleri
                                                   Modal(Of Form16)(Sub() Tikla(f.Button9), Sub(g) Tikla(g.Button6))
                                                   Assert.Equal(2, f.DataGridView1.Rows.Count)
                                                   Assert.Equal("FT-1", f.TextBox3.Text)
+                                                  MalzemesizKayitGeriAlinir(Sub() Tikla(f.Button6), f.ExcelBekle)
                                                   Assert.StartsWith("Silme Basarili|", Mesajlar(Sub() Tikla(f.Button6)).Last())
                                               End Sub)
                          End Sub)
@@ -105,7 +122,8 @@ Public Class AmbarOdemeTestleri
         Assert.Equal(0, ds.stok_dokum.Rows.Count)
     End Sub
 
-    ' Ihale: iki kalemli ihale kaydedilir, ihaleden 30'ar mal alinir (kalan 70), ihale Form58'de gorulup silinir.
+    ' Ihale: ikinci kalemi yazilamayan ihale hic kaydedilmez; iki kalemli ihale kaydedilir, ihaleden 30'ar mal alinir
+    ' (kaydi olmayan malzemeli alim hicbir sey yazmaz, kalan 70), ihale Form58'de gorulup silinir.
     <Fact>
     Public Sub IhaleKaydedilirMalAlinirVeSilinir()
         Hazirla()
@@ -124,6 +142,11 @@ Public Class AmbarOdemeTestleri
                                                   For Each r As DataGridViewRow In f.DataGridView1.Rows
                                                       r.Cells(4).Value = "100" : r.Cells(5).Value = "2"
                                                   Next
+                                                  Call New vt02DataSetTableAdapters.ihalelerTableAdapter().Fill(New vt02DataSet().ihaleler)
+                                                  DogrudanSql("vt02", "CREATE TRIGGER yazilamaz BEFORE INSERT ON ihale_detay WHEN NEW.malzeme_kodu = 'M2' BEGIN SELECT RAISE(ABORT, 'disk dolu'); END")
+                                                  Assert.StartsWith("Kayit Yapilamadi|", Mesajlar(Sub() Tikla(f.Button6)).Last())
+                                                  Assert.False(f.ExcelBekle.Visible)
+                                                  DogrudanSql("vt02", "DROP TRIGGER yazilamaz")
                                                   Assert.StartsWith("Islem Basarili|", Mesajlar(Sub() Tikla(f.Button6)).Last())
                                               End Sub)
                              Modal(Of Form59)(Sub() Tikla(f12.Button2),
@@ -132,6 +155,7 @@ Public Class AmbarOdemeTestleri
                                                   For Each r As DataGridViewRow In f.DataGridView1.Rows
                                                       r.Cells(4).Value = "30"
                                                   Next
+                                                  MalzemesizKayitGeriAlinir(Sub() Tikla(f.Button6), f.ExcelBekle)
                                                   Assert.StartsWith("Islem Basarili|", Mesajlar(Sub() Tikla(f.Button6)).Last())
                                               End Sub)
                              Modal(Of Form58)(Sub() Tikla(f12.Button13),

@@ -89,6 +89,7 @@ Public Class AnaPencereTestleri
                                               Sub(y)
                                                   y.TextBox26.Text = "veli" : y.TextBox1.Text = "v1" : y.TextBox2.Text = "v1"
                                                   Assert.StartsWith("Kullanici Olusturma Basarili|", Mesajlar(Sub() Tikla(y.Button3)).Single())
+                                                  Assert.NotEqual("v1", KayitliSifre("veli"))
                                               End Sub)
                              KullaniciSec(f)
                              Assert.Equal("veli", f.Label9.Text)
@@ -112,9 +113,9 @@ Public Class AnaPencereTestleri
                              f.CheckBox1.Checked = True
                              f.TextBox1.Text = "v2" : f.TextBox2.Text = "v2"
                              Mesajlar(Sub() Tikla(f.Button3))
+                             Assert.NotEqual("v2", KayitliSifre("veli"))
+                             Assert.True(New vt01DataSetTableAdapters.kullanicilarTableAdapter().SifreDogru("v2", KayitliSifre("veli")))
                              Dim ds As New vt01DataSet
-                             Call New vt01DataSetTableAdapters.kullanicilarTableAdapter().Kullanici_Bul(ds.kullanicilar, "veli")
-                             Assert.Equal("v2", ds.kullanicilar.Rows(0)("sifre"))
                              Call New vt01DataSetTableAdapters.yetkilerTableAdapter().Tum_Yetki_bul(ds.yetkiler, "veli")
                              Assert.Equal({1, 26}, ds.yetkiler.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("yetki"))).OrderBy(Function(k) k))
                              Assert.StartsWith("Silme Islemi Basarili|", Mesajlar(Sub() Tikla(f.Button2)).Last())

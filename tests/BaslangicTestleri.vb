@@ -1,6 +1,6 @@
 Public Class BaslangicTestleri
 
-    ' Ilk acilis: Yonetici sifresi olusturulur, ana pencere acilir; sonraki acilista o sifreyle girilir.
+    ' Ilk acilis: Yonetici sifresi olusturulur (duz metin saklanmaz), ana pencere acilir; sonraki acilista o sifreyle girilir.
     <Fact>
     Public Sub IlkAcilistaSifreOlusturulurVeSonrakiAcilistaGirilir()
         YeniVeritabani()
@@ -16,6 +16,7 @@ Public Class BaslangicTestleri
         Assert.Contains("Sifre Olusturma Basarili", Mesajlar(Sub() Tikla(Formlar.Form49.Label11)).Single())
         Assert.True(Formlar.Form1.Visible)
         Assert.Equal("Yonetici", Formlar.Form1.Label8.Text)
+        Assert.NotEqual("gizli1", KayitliSifre("Yonetici"))
 
         Dim dizin = AppDomain.CurrentDomain.GetData("DataDirectory")
         YeniVeritabani()
@@ -28,7 +29,7 @@ Public Class BaslangicTestleri
         Assert.True(Formlar.Form1.Visible)
     End Sub
 
-    ' Yonetici ve veritabaninda tanimli bir kullanici girer; yanlis sifre reddedilir.
+    ' Yonetici ve veritabaninda tanimli bir kullanici girer; yanlis sifre reddedilir; eski dosyada duz metin sifre ile de girilir.
     <Fact>
     Public Sub KullanicilarSifreleriyleGirerYanlisSifreReddedilir()
         YeniVeritabani()
@@ -37,8 +38,9 @@ Public Class BaslangicTestleri
         Dim kullanicilar As New vt01DataSetTableAdapters.kullanicilarTableAdapter
         kullanicilar.sifre_guncelle("ys", "Yonetici")
         kullanicilar.Insert("ayse", "as1")
+        DogrudanSql("vt01", "INSERT INTO kullanicilar VALUES ('eski', 'e1')")
         Formlar.Form49.Show()
-        Assert.Equal({"Yonetici", "ayse"}, Formlar.Form49.ComboBox1.Items.Cast(Of String)())
+        Assert.Equal({"Yonetici", "ayse", "eski"}, Formlar.Form49.ComboBox1.Items.Cast(Of String)())
         Formlar.Form49.ComboBox1.SelectedIndex = 1
         Formlar.Form49.TextBox1.Text = "yanlis"
         Assert.Contains("Kullanici Sifresi Hatali.!", Mesajlar(Sub() Tikla(Formlar.Form49.Label5)).Single())
@@ -47,6 +49,10 @@ Public Class BaslangicTestleri
         Tikla(Formlar.Form49.Label5)
         Assert.Equal("ayse", Formlar.Form1.Label8.Text)
         Assert.True(Formlar.Form1.Visible)
+        Formlar.Form49.ComboBox1.SelectedItem = "eski"
+        Formlar.Form49.TextBox1.Text = "e1"
+        Tikla(Formlar.Form49.Label5)
+        Assert.Equal("eski", Formlar.Form1.Label8.Text)
     End Sub
 
     ' Ana pencere kurum adini ve aktif yili gosterir; hic yil yoksa bu yili olusturur.

@@ -42,7 +42,8 @@ Public Class TemelTanimlarTestleri
                                   End Sub)
     End Sub
 
-    ' Malzeme grubu ve birimiyle eklenir; ayni kodla kayit onu gunceller (ikinci satir olmaz); bos kod reddedilir; silinir.
+    ' Malzeme grubu ve birimiyle eklenir; ayni kodla kayit onu gunceller (ikinci satir olmaz, temiz ekranda da stok
+    ' korunur; yazilamayan kayit eskisini silmez); bos kod reddedilir; silinir.
     <Fact>
     Public Sub MalzemeEklenirGuncellenirSilinir()
         YeniVeritabani()
@@ -57,6 +58,12 @@ Public Class TemelTanimlarTestleri
                 Mesajlar(Sub() Tikla(f.Button3))
                 Dim r = f.Vt01DataSet.malzemeler.Rows.Cast(Of DataRow).Single()
                 Assert.Equal("M1|KIRMIZI MERCIMEK|BAKLIYAT|KILOGRAM", r("kodu") & "|" & r("adi") & "|" & r("grup_adi") & "|" & r("brim_adi"))
+                Call New vt01DataSetTableAdapters.malzemelerTableAdapter().Miktar_Guncelle(7, "M1")
+                f.TextBox1.Text = "M1" : f.TextBox3.Text = "KIRMIZI MERCIMEK" : f.TextBox4.Text = "x"
+                Assert.StartsWith("Kayit Yapilamadi|", Mesajlar(Sub() Tikla(f.Button3)).Last())
+                f.TextBox4.Text = "1"
+                Mesajlar(Sub() Tikla(f.Button3))
+                Assert.Equal(7D, f.Vt01DataSet.malzemeler.Rows.Cast(Of DataRow).Single()("ambardaki_miktar"))
                 Tikla(f.Button1)
                 Assert.StartsWith("Islem Basarili|", Mesajlar(Sub() Tikla(f.Button4)).Last())
                 Assert.Equal(0, f.MalzemelerDataGridView.Rows.Count)

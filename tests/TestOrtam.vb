@@ -27,6 +27,21 @@ Friend Module TestOrtam
         Return dizin
     End Function
 
+    ' Kullanicinin veritabaninda saklanan sifresi.
+    Public Function KayitliSifre(kadi As String) As String
+        Dim ds As New vt01DataSet
+        Call New vt01DataSetTableAdapters.kullanicilarTableAdapter().Kullanici_Bul(ds.kullanicilar, kadi)
+        Return CStr(ds.kullanicilar.Rows(0)("sifre"))
+    End Function
+
+    ' Programin disindan, veri klasorundeki vt01.db ya da vt02.db dosyasinda dogrudan calisan SQL.
+    Public Sub DogrudanSql(vt As String, sql As String)
+        Using b As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(CStr(AppDomain.CurrentDomain.GetData("DataDirectory")), vt & ".db"))
+            b.Open()
+            Call New Mono.Data.Sqlite.SqliteCommand(sql, b).ExecuteNonQuery()
+        End Using
+    End Sub
+
     ' Kontrolun Click olayini kullanicinin tiklamasi gibi tetikler (Label'lar da).
     Public Sub Tikla(kontrol As Control)
         GetType(Control).GetMethod("OnClick", Gizli).Invoke(kontrol, {EventArgs.Empty})
